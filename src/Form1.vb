@@ -54,8 +54,8 @@ Public Class Form1
 
         If RadioButton2.Checked Then
             Randomize()
-            ' Int(Rnd() * n) + 1 yields 1..n; with n = 100 and Rnd() = 0.999 the guess is 100.
-            play = Int(Rnd() * ken2) + 1
+            ' Int(Rnd() * n) + 1 yields 1..n; with n = 50 and Rnd() = 0.999 the guess is 50.
+            play = Int(Rnd() * itn) + 1
             Label17.Text = play
             ' Comparing a number with label text converts the text to a number, so these are
             ' numeric tests. A guess strictly between the lower hint and the secret raises the
@@ -65,9 +65,8 @@ Public Class Form1
             ElseIf play < Label11.Text And play > Label1.Text Then : Label11.Text = play
             ElseIf play > Label11.Text Then : play = play
             ElseIf play < Label2.Text Then : play = play
-            Else
-                ' Reached when the guess matches none of the branches above. A guess equal to the
-                ' secret lands here and ends the round as a loss for the player.
+            ElseIf play = Label1.Text Then
+                ' A guess equal to the secret ends the round as a loss for the player.
                 Label1.Text = play
                 ' The secret label has a black background and black text during play, so switching
                 ' to yellow reveals the number.
@@ -134,13 +133,13 @@ Public Class Form1
         End If
         If RadioButton3.Checked Then
             Randomize()
-            play = Int(Rnd() * itn) + 1
+            play = Int(Rnd() * ken2) + 1
             Label17.Text = play
             If play > Label2.Text And play < Label1.Text Then : Label2.Text = play
             ElseIf play < Label12.Text And play > Label1.Text Then : Label12.Text = play
-            ElseIf play > Label2.Text Then : play = play
+            ElseIf play > Label12.Text Then : play = play
             ElseIf play < Label2.Text Then : play = play
-            Else
+            ElseIf play = Label1.Text Then
                 Label1.Text = play
                 Label1.ForeColor = Color.Yellow
 
@@ -209,7 +208,7 @@ Public Class Form1
             ElseIf play < Label1.Text Then
             ElseIf play > Label3.Text Then : play = play
             ElseIf play < Label2.Text Then : play = play
-            Else
+            ElseIf play = Label1.Text Then
                 Label1.Text = play
                 Label1.ForeColor = Color.Yellow
 
@@ -274,13 +273,13 @@ Public Class Form1
         ElseIf num > rr And RadioButton1.Checked Then : Label5.Text = "錯誤"
         ElseIf num > itn And RadioButton2.Checked Then : Label5.Text = "錯誤"
         ElseIf num > ken2 And RadioButton3.Checked Then : Label5.Text = "錯誤"
-        ElseIf num < hh Then : Label5.Text = "太小" : Label2.Text = TextBox1.Text : Label7.Text = Val(Label7.Text) - 1
-        ElseIf num > hh Then : Label5.Text = "太大" : Label3.Text = TextBox1.Text : Label12.Text = TextBox1.Text : Label11.Text = TextBox1.Text : Label7.Text = Val(Label7.Text) - 1
+        ElseIf num < hh Then : Label5.Text = "太小" : Label2.Text = num : Label7.Text = Val(Label7.Text) - 1
+        ElseIf num > hh Then : Label5.Text = "太大" : Label3.Text = num : Label12.Text = num : Label11.Text = num : Label7.Text = Val(Label7.Text) - 1
         Else
             Label5.Text = "估中"
             ' The sound plays in the background while the message box below is open and is stopped
             ' once it closes.
-            My.Computer.Audio.Play(My.Resources.MS900069459, AudioPlayMode.Background) : Label1.Text = TextBox1.Text
+            My.Computer.Audio.Play(My.Resources.MS900069459, AudioPlayMode.Background) : Label1.Text = num
             Timer1.Stop()
             Button2.Enabled = True
             TextBox1.Enabled = False
@@ -328,7 +327,7 @@ Public Class Form1
 
         End If
         'pro28 當玩家估中電腦所執子，則遊戲結束。
-        If TextBox1.Text = play = Label1.Text Then
+        If num = play = Label1.Text Then
             ' co is set only here, so the No check below fires only after this tie prompt. It is a
             ' local and starts at 0 on each click.
             co = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "平手,你是否再嘗試", MsgBoxStyle.YesNo)
