@@ -39,8 +39,8 @@ Public Class Form1
         Dim kk As UInt32
         Dim ko As UInt32
         ' Val returns 0 for empty or non-numeric text and reads only a leading number. So "12abc"
-        ' counts as 12, and a blank entry fails the lower-bound check below.
-        Dim num As UInt32 = Val(TextBox1.Text)
+        ' counts as 12, and a blank or negative entry counts as 0 and fails the lower-bound check.
+        Dim num As UInt32 = Math.Max(Val(TextBox1.Text), 0)
         Dim hh As UInt32 = Label1.Text
         ' These bounds are captured before the computer moves. The player's entry is therefore
         ' judged against the hints as they stood when the button was pressed, even if the computer
@@ -74,6 +74,7 @@ Public Class Form1
 
                 ' The controls are reset after this prompt whatever the answer. ko only decides
                 ' whether the session is closed as well.
+                Timer1.Stop()
                 ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
                 ' On Yes the round is over, but Button3 stays shown so the player can pick a level
                 ' again. The level buttons remain disabled until then.
@@ -144,6 +145,7 @@ Public Class Form1
                 Label1.ForeColor = Color.Yellow
 
 
+                Timer1.Stop()
                 ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
 
                 Button3.Visible = True
@@ -213,6 +215,7 @@ Public Class Form1
                 Label1.ForeColor = Color.Yellow
 
 
+                Timer1.Stop()
                 ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
                 Button3.Visible = True
                 RadioButton1.Visible = True
@@ -313,14 +316,15 @@ Public Class Form1
 
             ' The board ranks by the seconds left on Label8. Rows pair Label21 with Label24,
             ' Label22 with Label25 and Label23 with Label26 as score and name. The name comes from
-            ' na, read at the top, because the name box has already been cleared above.
-            If Label8.Text > Label21.Text < Label22.Text < Label23.Text Then
+            ' na, read at the top, because the name box has already been cleared above. Val makes
+            ' each test numeric, so 5 seconds ranks below 25.
+            If Val(Label8.Text) > Label21.Text Then
                 Label21.Text = Label8.Text
                 Label24.Text = na
-            ElseIf Label8.Text > Label22.Text And Label8.Text < Label21.Text Then
+            ElseIf Val(Label8.Text) > Label22.Text And Val(Label8.Text) < Label21.Text Then
                 Label22.Text = Label8.Text
                 Label25.Text = na
-            ElseIf Label8.Text > Label23.Text And Label8.Text < Label22.Text Then
+            ElseIf Val(Label8.Text) > Label23.Text And Val(Label8.Text) < Label22.Text Then
                 Label23.Text = Label8.Text
                 Label26.Text = na
             End If
@@ -330,9 +334,9 @@ Public Class Form1
         If num = play = Label1.Text Then
             ' co is set only here, so the No check below fires only after this tie prompt. It is a
             ' local and starts at 0 on each click.
+            Timer1.Stop()
             co = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "平手,你是否再嘗試", MsgBoxStyle.YesNo)
 
-            Timer1.Stop()
             Button3.Visible = True
             RadioButton1.Visible = True
             RadioButton2.Visible = True
@@ -391,6 +395,7 @@ Public Class Form1
         If Val(Label7.Text) = 0 Then
             ' Label7 reaches 0 after ten too-small or too-big entries. This prompt follows the
             ' same Yes/No reset as the other endings.
+            Timer1.Stop()
             kk = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "沒有機會,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
 
             Button3.Visible = True
@@ -613,8 +618,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Retry resets the counters and re-enables the level buttons, so a new round starts from the
-    ''' level choice. Name and gender are kept.
+    ''' Retry resets the counters, re-enables the level buttons and clears the last choice, so a new
+    ''' round starts from the level choice, the same level included. Name and gender are kept.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Label8.Text = Val(Label8.Text) - 1
@@ -631,6 +636,9 @@ Public Class Form1
         RadioButton1.Enabled = True
         RadioButton2.Enabled = True
         RadioButton3.Enabled = True
+        RadioButton1.Checked = False
+        RadioButton2.Checked = False
+        RadioButton3.Checked = False
         Label13.Visible = True
         Label11.Visible = False
         Label12.Visible = False
@@ -654,7 +662,8 @@ Public Class Form1
             Button5.Enabled = True
             Button4.Enabled = False
         Else
-            ' Locks the player details for the session and opens the level choice.
+            ' Locks the player details for the session and opens the level choice, cleared so that
+            ' the last session's level can be picked again.
             Button5.Enabled = False
             TextBox2.Enabled = False
             DateTimePicker1.Enabled = False
@@ -663,6 +672,9 @@ Public Class Form1
             RadioButton1.Enabled = True
             RadioButton2.Enabled = True
             RadioButton3.Enabled = True
+            RadioButton1.Checked = False
+            RadioButton2.Checked = False
+            RadioButton3.Checked = False
         End If
     End Sub
 

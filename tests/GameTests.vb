@@ -107,7 +107,8 @@ Public Class GameTests
     <Fact>
     Sub WinShowsThePictureAndRecordsTheBoard()
         Using f = Easy("10")
-            f.Label8.Text = "25"
+            ' An earlier win with 3 seconds left: 25 ranks above it as a number, not as text.
+            f.Label8.Text = "25" : f.Label21.Text = "3"
             Dim boxes = Turn(f, "10")
             Assert.Equal("Amy" & vbLf & "女" & vbLf & f.DateTimePicker1.Text & vbLf & "恭喜!估對了,遊戲結束.", boxes.Single())
             Assert.True(f.PictureBox1.Visible And f.Button2.Enabled)
@@ -149,6 +150,12 @@ Public Class GameTests
             Assert.Contains("沒有機會", Turn(f, "5", DialogResult.No).Single())
             Assert.True(f.Button2.Enabled)
             Assert.Equal("10", f.Label7.Text)
+            ' A new session can pick the same level again.
+            Answer(AddressOf f.Button2.PerformClick)
+            f.TextBox2.Text = "Bob"
+            f.Button5.PerformClick()
+            f.RadioButton1.Checked = True
+            Assert.True(f.Button1.Enabled And f.Timer1.Enabled)
         End Using
     End Sub
 
@@ -174,6 +181,8 @@ Public Class GameTests
             Assert.True(f.RadioButton1.Enabled And f.RadioButton2.Enabled And f.RadioButton3.Enabled)
             Assert.False(f.Button3.Visible)
             Assert.Equal({"10", "30"}, {f.Label7.Text, f.Label8.Text})
+            f.RadioButton1.Checked = True
+            Assert.True(f.Button1.Enabled And f.Timer1.Enabled)
         End Using
     End Sub
 
