@@ -34,48 +34,48 @@ Public Class Form1
     ''' and out-of-tries checks run.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim play As UInt32
-        Dim co As UInt32
-        Dim kk As UInt32
-        Dim ko As UInt32
+        Dim computerGuess As UInt32
+        Dim tieAnswer As UInt32
+        Dim noTriesAnswer As UInt32
+        Dim lossAnswer As UInt32
         ' Val returns 0 for empty or non-numeric text and reads only a leading number. So "12abc"
         ' counts as 12, and a blank or negative entry counts as 0 and fails the lower-bound check.
         Dim num As UInt32 = Math.Max(Val(TextBox1.Text), 0)
-        Dim hh As UInt32 = Label1.Text
+        Dim secret As UInt32 = Label1.Text
         ' These bounds are captured before the computer moves. The player's entry is therefore
         ' judged against the hints as they stood when the button was pressed, even if the computer
         ' narrows them in this same turn.
-        Dim tt As UInt32 = Label2.Text
-        Dim rr As UInt32 = Label3.Text
-        Dim itn As UInt32 = Label11.Text
-        Dim ken2 As UInt32 = Label12.Text
-        Dim na As String = TextBox2.Text
+        Dim lowerHint As UInt32 = Label2.Text
+        Dim easyUpperHint As UInt32 = Label3.Text
+        Dim normalUpperHint As UInt32 = Label11.Text
+        Dim hardUpperHint As UInt32 = Label12.Text
+        Dim playerName As String = TextBox2.Text
 
 
         If RadioButton2.Checked Then
             Randomize()
             ' Int(Rnd() * n) + 1 yields 1..n; with n = 50 and Rnd() = 0.999 the guess is 50.
-            play = Int(Rnd() * itn) + 1
-            Label17.Text = play
+            computerGuess = Int(Rnd() * normalUpperHint) + 1
+            Label17.Text = computerGuess
             ' Comparing a number with label text converts the text to a number, so these are
             ' numeric tests. A guess strictly between the lower hint and the secret raises the
             ' lower hint. One strictly between the secret and the upper hint lowers the upper
             ' hint.
-            If play > Label2.Text And play < Label1.Text Then : Label2.Text = play
-            ElseIf play < Label11.Text And play > Label1.Text Then : Label11.Text = play
-            ElseIf play > Label11.Text Then : play = play
-            ElseIf play < Label2.Text Then : play = play
-            ElseIf play = Label1.Text Then
+            If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
+            ElseIf computerGuess < Label11.Text And computerGuess > Label1.Text Then : Label11.Text = computerGuess
+            ElseIf computerGuess > Label11.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess = Label1.Text Then
                 ' A guess equal to the secret ends the round as a loss for the player.
-                Label1.Text = play
+                Label1.Text = computerGuess
                 ' The secret label has a black background and black text during play, so switching
                 ' to yellow reveals the number.
                 Label1.ForeColor = Color.Yellow
 
-                ' The controls are reset after this prompt whatever the answer. ko only decides
-                ' whether the session is closed as well.
+                ' The controls are reset after this prompt whatever the answer. lossAnswer only
+                ' decides whether the session is closed as well.
                 Timer1.Stop()
-                ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
+                lossAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
                 ' On Yes the round is over, but Button3 stays shown so the player can pick a level
                 ' again. The level buttons remain disabled until then.
                 Button3.Visible = True
@@ -102,7 +102,7 @@ Public Class Form1
 
                 ' On No the session ends: the start button returns and the name is cleared, so
                 ' Button2 must run again before another round.
-                If ko = vbNo Then
+                If lossAnswer = vbNo Then
                     Timer1.Stop()
                     RadioButton1.Visible = True
                     RadioButton2.Visible = True
@@ -134,19 +134,19 @@ Public Class Form1
         End If
         If RadioButton3.Checked Then
             Randomize()
-            play = Int(Rnd() * ken2) + 1
-            Label17.Text = play
-            If play > Label2.Text And play < Label1.Text Then : Label2.Text = play
-            ElseIf play < Label12.Text And play > Label1.Text Then : Label12.Text = play
-            ElseIf play > Label12.Text Then : play = play
-            ElseIf play < Label2.Text Then : play = play
-            ElseIf play = Label1.Text Then
-                Label1.Text = play
+            computerGuess = Int(Rnd() * hardUpperHint) + 1
+            Label17.Text = computerGuess
+            If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
+            ElseIf computerGuess < Label12.Text And computerGuess > Label1.Text Then : Label12.Text = computerGuess
+            ElseIf computerGuess > Label12.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess = Label1.Text Then
+                Label1.Text = computerGuess
                 Label1.ForeColor = Color.Yellow
 
 
                 Timer1.Stop()
-                ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
+                lossAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
 
                 Button3.Visible = True
                 RadioButton1.Visible = True
@@ -169,7 +169,7 @@ Public Class Form1
                 My.Computer.Audio.Stop()
                 Label17.Text = ""
 
-                If ko = vbNo Then
+                If lossAnswer = vbNo Then
                     Timer1.Stop()
                     RadioButton1.Visible = True
                     RadioButton2.Visible = True
@@ -201,22 +201,22 @@ Public Class Form1
         End If
         If RadioButton1.Checked Then
             Randomize()
-            play = Int(Rnd() * rr) + 1
-            Label17.Text = play
+            computerGuess = Int(Rnd() * easyUpperHint) + 1
+            Label17.Text = computerGuess
             ' In easy mode an extra empty branch takes any guess below the secret that did not
             ' raise the lower hint, so such a guess does not reach the loss branch.
-            If play > Label2.Text And play < Label1.Text Then : Label2.Text = play
-            ElseIf play < Label3.Text And play > Label1.Text Then : Label3.Text = play
-            ElseIf play < Label1.Text Then
-            ElseIf play > Label3.Text Then : play = play
-            ElseIf play < Label2.Text Then : play = play
-            ElseIf play = Label1.Text Then
-                Label1.Text = play
+            If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
+            ElseIf computerGuess < Label3.Text And computerGuess > Label1.Text Then : Label3.Text = computerGuess
+            ElseIf computerGuess < Label1.Text Then
+            ElseIf computerGuess > Label3.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess = Label1.Text Then
+                Label1.Text = computerGuess
                 Label1.ForeColor = Color.Yellow
 
 
                 Timer1.Stop()
-                ko = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
+                lossAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "你輸了,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
                 Button3.Visible = True
                 RadioButton1.Visible = True
                 RadioButton2.Visible = True
@@ -237,7 +237,7 @@ Public Class Form1
                 TextBox2.Enabled = False
                 My.Computer.Audio.Stop()
                 Label17.Text = ""
-                If ko = vbNo Then
+                If lossAnswer = vbNo Then
                     Timer1.Stop()
                     RadioButton1.Visible = True
                     RadioButton2.Visible = True
@@ -272,12 +272,12 @@ Public Class Form1
         ' Order matters here. The range checks come first, so an entry outside the current hints
         ' shows 錯誤 and costs no try. Only 太小 and 太大 decrement Label7. A too-big entry is written
         ' to all three upper-hint labels, since only the active level's label is visible.
-        If num < tt Then : Label5.Text = "錯誤"
-        ElseIf num > rr And RadioButton1.Checked Then : Label5.Text = "錯誤"
-        ElseIf num > itn And RadioButton2.Checked Then : Label5.Text = "錯誤"
-        ElseIf num > ken2 And RadioButton3.Checked Then : Label5.Text = "錯誤"
-        ElseIf num < hh Then : Label5.Text = "太小" : Label2.Text = num : Label7.Text = Val(Label7.Text) - 1
-        ElseIf num > hh Then : Label5.Text = "太大" : Label3.Text = num : Label12.Text = num : Label11.Text = num : Label7.Text = Val(Label7.Text) - 1
+        If num < lowerHint Then : Label5.Text = "錯誤"
+        ElseIf num > easyUpperHint And RadioButton1.Checked Then : Label5.Text = "錯誤"
+        ElseIf num > normalUpperHint And RadioButton2.Checked Then : Label5.Text = "錯誤"
+        ElseIf num > hardUpperHint And RadioButton3.Checked Then : Label5.Text = "錯誤"
+        ElseIf num < secret Then : Label5.Text = "太小" : Label2.Text = num : Label7.Text = Val(Label7.Text) - 1
+        ElseIf num > secret Then : Label5.Text = "太大" : Label3.Text = num : Label12.Text = num : Label11.Text = num : Label7.Text = Val(Label7.Text) - 1
         Else
             Label5.Text = "估中"
             ' The sound plays in the background while the message box below is open and is stopped
@@ -316,26 +316,26 @@ Public Class Form1
 
             ' The board ranks by the seconds left on Label8. Rows pair Label21 with Label24,
             ' Label22 with Label25 and Label23 with Label26 as score and name. The name comes from
-            ' na, read at the top, because the name box has already been cleared above. Val makes
-            ' each test numeric, so 5 seconds ranks below 25.
+            ' playerName, read at the top, because the name box has already been cleared above. Val
+            ' makes each test numeric, so 5 seconds ranks below 25.
             If Val(Label8.Text) > Label21.Text Then
                 Label21.Text = Label8.Text
-                Label24.Text = na
+                Label24.Text = playerName
             ElseIf Val(Label8.Text) > Label22.Text And Val(Label8.Text) < Label21.Text Then
                 Label22.Text = Label8.Text
-                Label25.Text = na
+                Label25.Text = playerName
             ElseIf Val(Label8.Text) > Label23.Text And Val(Label8.Text) < Label22.Text Then
                 Label23.Text = Label8.Text
-                Label26.Text = na
+                Label26.Text = playerName
             End If
 
         End If
         'pro28 當玩家估中電腦所執子，則遊戲結束。
-        If num = play = Label1.Text Then
-            ' co is set only here, so the No check below fires only after this tie prompt. It is a
-            ' local and starts at 0 on each click.
+        If num = computerGuess = Label1.Text Then
+            ' tieAnswer is set only here, so the No check below fires only after this tie prompt. It
+            ' is a local and starts at 0 on each click.
             Timer1.Stop()
-            co = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "平手,你是否再嘗試", MsgBoxStyle.YesNo)
+            tieAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "平手,你是否再嘗試", MsgBoxStyle.YesNo)
 
             Button3.Visible = True
             RadioButton1.Visible = True
@@ -360,8 +360,8 @@ Public Class Form1
             My.Computer.Audio.Stop()
 
         End If
-        ' When no tie occurred co is 0, which never equals vbNo (7).
-        If co = vbNo Then
+        ' When no tie occurred tieAnswer is 0, which never equals vbNo (7).
+        If tieAnswer = vbNo Then
             Timer1.Stop()
             RadioButton1.Visible = True
             RadioButton2.Visible = True
@@ -396,7 +396,7 @@ Public Class Form1
             ' Label7 reaches 0 after ten too-small or too-big entries. This prompt follows the
             ' same Yes/No reset as the other endings.
             Timer1.Stop()
-            kk = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "沒有機會,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
+            noTriesAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "沒有機會,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
 
             Button3.Visible = True
             RadioButton1.Visible = True
@@ -421,8 +421,8 @@ Public Class Form1
             My.Computer.Audio.Stop()
 
         End If
-        ' kk, like co, stays 0 unless the prompt above ran.
-        If kk = vbNo Then
+        ' noTriesAnswer, like tieAnswer, stays 0 unless the prompt above ran.
+        If noTriesAnswer = vbNo Then
             Timer1.Stop()
             RadioButton1.Visible = True
             RadioButton2.Visible = True
@@ -460,13 +460,13 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 1000 ms, so Label8 counts down whole seconds from 30.
-        Dim ok As Integer
+        Dim timeUpAnswer As Integer
         Label8.Text = Val(Label8.Text) - 1
         If Val(Label8.Text) = 0 Then
             ' Stopped before the prompt because a modal message box keeps pumping messages, and a
             ' running timer would go on ticking behind it.
             Timer1.Stop()
-            ok = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "時間到,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
+            timeUpAnswer = MsgBox(TextBox2.Text & ComboBox1.Text & DateTimePicker1.Text & "時間到,你是否再嘗試", MsgBoxStyle.YesNo, "遊戲結束")
 
             Button3.Visible = True
             ' On Yes the start button stays disabled; the player continues through Button3.
@@ -489,7 +489,7 @@ Public Class Form1
             Button5.Enabled = False
             TextBox2.Enabled = False
             My.Computer.Audio.Stop()
-            If ok = vbNo Then
+            If timeUpAnswer = vbNo Then
                 Timer1.Stop()
                 RadioButton1.Visible = True
                 RadioButton2.Visible = True
@@ -543,11 +543,11 @@ Public Class Form1
             ' The 30-second clock starts when the level is picked, not when Button2 is clicked.
             Timer1.Start()
             Randomize()
-            Dim jj As Integer
+            Dim secret As Integer
             ' Rnd() is in [0, 1), so Rnd() * 28 + 2 lies in [2, 30) and Int gives 2..29; Rnd() =
             ' 0.5 gives 16.
-            jj = Int(Rnd() * 28 + 2)
-            Label1.Text = jj
+            secret = Int(Rnd() * 28 + 2)
+            Label1.Text = secret
             Button1.Enabled = True
             TextBox1.Enabled = True
             ' Disabling start and hiding the other levels stops a round from being restarted or
@@ -571,10 +571,10 @@ Public Class Form1
             RadioButton3.Visible = False
             RadioButton2.Visible = True
             Randomize()
-            Dim jj As Integer
+            Dim secret As Integer
             ' Gives 2..49; Rnd() = 0.5 gives 26.
-            jj = Int(Rnd() * 48 + 2)
-            Label1.Text = jj
+            secret = Int(Rnd() * 48 + 2)
+            Label1.Text = secret
             Button1.Enabled = True
             TextBox1.Enabled = True
             Button2.Enabled = False
@@ -595,10 +595,10 @@ Public Class Form1
             RadioButton1.Visible = False
             RadioButton3.Visible = True
             Randomize()
-            Dim jj As Integer
+            Dim secret As Integer
             ' Gives 2..99; Rnd() = 0.5 gives 51.
-            jj = Int(Rnd() * 98 + 2)
-            Label1.Text = jj
+            secret = Int(Rnd() * 98 + 2)
+            Label1.Text = secret
             Button1.Enabled = True
             TextBox1.Enabled = True
             Button2.Enabled = False
@@ -684,15 +684,15 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Randomize()
-        Dim ss As Integer
-        ss = Int(Rnd() * 7 + 1)
-        If ss = 1 Then : Label16.ForeColor = Color.Red
-        ElseIf ss = 2 Then : Label16.ForeColor = Color.Orange
-        ElseIf ss = 3 Then : Label16.ForeColor = Color.Yellow
-        ElseIf ss = 4 Then : Label16.ForeColor = Color.Green
-        ElseIf ss = 5 Then : Label16.ForeColor = Color.Blue
-        ElseIf ss = 6 Then : Label16.ForeColor = Color.Cyan
-        ElseIf ss = 7 Then : Label16.ForeColor = Color.Purple
+        Dim colourNumber As Integer
+        colourNumber = Int(Rnd() * 7 + 1)
+        If colourNumber = 1 Then : Label16.ForeColor = Color.Red
+        ElseIf colourNumber = 2 Then : Label16.ForeColor = Color.Orange
+        ElseIf colourNumber = 3 Then : Label16.ForeColor = Color.Yellow
+        ElseIf colourNumber = 4 Then : Label16.ForeColor = Color.Green
+        ElseIf colourNumber = 5 Then : Label16.ForeColor = Color.Blue
+        ElseIf colourNumber = 6 Then : Label16.ForeColor = Color.Cyan
+        ElseIf colourNumber = 7 Then : Label16.ForeColor = Color.Purple
         End If
         'pro1 程式需加旋律、圖片、顏色及變色之設定。
     End Sub
