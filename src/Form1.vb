@@ -330,7 +330,7 @@ Public Class Form1
             End If
 
         End If
-        'pro28 當玩家估中電腦所執子，則遊戲結束。
+        '當玩家估中電腦所執子，則遊戲結束。
         If num = computerGuess = Label1.Text Then
             ' tieAnswer is set only here, so the No check below fires only after this tie prompt. It
             ' is a local and starts at 0 on each click.
@@ -391,7 +391,7 @@ Public Class Form1
             My.Computer.Audio.Stop()
 
         End If
-        'pro29 當玩家機會用盡時，除非選擇繼續比賽，否則遊戲結束。
+        '當玩家機會用盡時，除非選擇繼續比賽，否則遊戲結束。
         If Val(Label7.Text) = 0 Then
             ' Label7 reaches 0 after ten too-small or too-big entries. This prompt follows the
             ' same Yes/No reset as the other endings.
@@ -456,7 +456,7 @@ Public Class Form1
         ' Clears the entry box after every turn, including out-of-range ones.
         TextBox1.Text = ""
     End Sub
-    'pro30 除了估中所執之數外，每估錯一次，機會減一。
+    '除了估中所執之數外，每估錯一次，機會減一。
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 1000 ms, so Label8 counts down whole seconds from 30.
@@ -529,7 +529,7 @@ Public Class Form1
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
             My.Computer.Audio.Play(My.Resources.童年, AudioPlayMode.Background)
-            'pro21 遊戲中所執之數，以隨機產生為原則，易級之數須介於２至３０之間。
+            '遊戲中所執之數，以隨機產生為原則，易級之數須介於２至３０之間。
             Label3.Text = 30
             ' Lower hint 1 and upper hint 30 lie outside the secret's range. The secret therefore
             ' starts strictly between the hints, as the strict comparisons in Button1_Click
@@ -562,7 +562,7 @@ Public Class Form1
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
             My.Computer.Audio.Play(My.Resources.童年, AudioPlayMode.Background)
-            'pro22 一般之數須介於２至５０之間。
+            '一般之數須介於２至５０之間。
             Label2.Text = 1
             Label11.Text = 50
             Label11.Visible = True
@@ -586,7 +586,7 @@ Public Class Form1
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
             My.Computer.Audio.Play(My.Resources.童年, AudioPlayMode.Background)
-            'pro23 困難之數須介於２至１００之間。
+            '困難之數須介於２至１００之間。
             Label2.Text = 1
             Label12.Text = 100
             Label12.Visible = True
@@ -694,7 +694,7 @@ Public Class Form1
         ElseIf colourNumber = 6 Then : Label16.ForeColor = Color.Cyan
         ElseIf colourNumber = 7 Then : Label16.ForeColor = Color.Purple
         End If
-        'pro1 程式需加旋律、圖片、顏色及變色之設定。
+        '程式需加旋律、圖片、顏色及變色之設定。
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
@@ -706,5 +706,5 @@ Public Class Form1
         DateTimePicker1.MinDate = New Date(2012, 1, 1)
         DateTimePicker1.MaxDate = New Date(2050, 12, 31)
     End Sub
-    'pro27 對所猜數，系統須自動具有判錯功能。
+    '對所猜數，系統須自動具有判錯功能。
 End Class
