@@ -63,8 +63,8 @@ Public Class Form1
             ' hint.
             If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
             ElseIf computerGuess < Label11.Text And computerGuess > Label1.Text Then : Label11.Text = computerGuess
-            ElseIf computerGuess > Label11.Text Then : computerGuess = computerGuess
-            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess > Label11.Text Then
+            ElseIf computerGuess < Label2.Text Then
             ElseIf computerGuess = Label1.Text Then
                 ' A guess equal to the secret ends the round as a loss for the player.
                 Label1.Text = computerGuess
@@ -138,8 +138,8 @@ Public Class Form1
             Label17.Text = computerGuess
             If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
             ElseIf computerGuess < Label12.Text And computerGuess > Label1.Text Then : Label12.Text = computerGuess
-            ElseIf computerGuess > Label12.Text Then : computerGuess = computerGuess
-            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess > Label12.Text Then
+            ElseIf computerGuess < Label2.Text Then
             ElseIf computerGuess = Label1.Text Then
                 Label1.Text = computerGuess
                 Label1.ForeColor = Color.Yellow
@@ -208,8 +208,8 @@ Public Class Form1
             If computerGuess > Label2.Text And computerGuess < Label1.Text Then : Label2.Text = computerGuess
             ElseIf computerGuess < Label3.Text And computerGuess > Label1.Text Then : Label3.Text = computerGuess
             ElseIf computerGuess < Label1.Text Then
-            ElseIf computerGuess > Label3.Text Then : computerGuess = computerGuess
-            ElseIf computerGuess < Label2.Text Then : computerGuess = computerGuess
+            ElseIf computerGuess > Label3.Text Then
+            ElseIf computerGuess < Label2.Text Then
             ElseIf computerGuess = Label1.Text Then
                 Label1.Text = computerGuess
                 Label1.ForeColor = Color.Yellow
